@@ -183,6 +183,7 @@ Public Class khaithac
     Private Sub Bp1_Click(sender As Object, e As EventArgs) Handles Bp1.Click
         ' The report path is set here because Reset in Bthuchien cleared it.
         ReportViewer1.LocalReport.ReportPath = _thumuc & "\b" & _bieu & "\bcchuan.rdlc"
+        xcapbc = "Cộng dồn "
         Dim reportparameter As Microsoft.Reporting.WinForms.ReportParameter
         Dim lstparameter As New List(Of Microsoft.Reporting.WinForms.ReportParameter)
         reportparameter = Nothing
@@ -230,6 +231,7 @@ Public Class khaithac
 
     Private Sub Bp2_Click(sender As Object, e As EventArgs) Handles Bp2.Click
         ReportViewer1.LocalReport.ReportPath = _thumuc & "\b" & _bieu & "\bcchuanp2.rdlc"
+        xcapbc = "Cộng dồn "
         Dim reportparameter As Microsoft.Reporting.WinForms.ReportParameter
         Dim lstparameter As New List(Of Microsoft.Reporting.WinForms.ReportParameter)
         reportparameter = Nothing
@@ -237,7 +239,12 @@ Public Class khaithac
         lstparameter.Add(reportparameter)
         reportparameter = New Microsoft.Reporting.WinForms.ReportParameter("coquan", _xcoquan & " " & _xtendonvi)
         lstparameter.Add(reportparameter)
-        reportparameter = New Microsoft.Reporting.WinForms.ReportParameter("thoigian", "Từ tháng " & Ttuthang.Text & "/" & Ttunam.Text & " đến tháng " & Tdenthang.Text & "/" & Tdennam.Text)
+        If xcanam > 0 Then
+            If xtuthang = 13 Then reportparameter = New Microsoft.Reporting.WinForms.ReportParameter("thoigian", "6 tháng " & Str(xtunam)) Else reportparameter = New Microsoft.Reporting.WinForms.ReportParameter("thoigian", "12 tháng " & Str(xtunam))
+            xcapbc = ""
+        Else
+            reportparameter = New Microsoft.Reporting.WinForms.ReportParameter("thoigian", "Từ tháng " & Ttuthang.Text & "/" & Ttunam.Text & " đến tháng " & Tdenthang.Text & "/" & Tdennam.Text)
+        End If
         lstparameter.Add(reportparameter)
         reportparameter = New Microsoft.Reporting.WinForms.ReportParameter("bieuso", "Biểu số " & _bieu & "/2019")
         lstparameter.Add(reportparameter)
@@ -275,7 +282,7 @@ Public Class khaithac
         Tdieuluat.Text = _xgiatri
     End Sub
 
-    Private Sub Ttuthang_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub Ttuthang_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Ttuthang.KeyPress
         If e.KeyChar <> ChrW(Keys.Back) Then
             If Char.IsNumber(e.KeyChar) Then
                 Exit Sub
@@ -285,7 +292,7 @@ Public Class khaithac
         End If
     End Sub
 
-    Private Sub Ttunam_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub Ttunam_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Ttunam.KeyPress
         If e.KeyChar <> ChrW(Keys.Back) Then
             If Char.IsNumber(e.KeyChar) Then
                 Exit Sub
@@ -295,7 +302,7 @@ Public Class khaithac
         End If
     End Sub
 
-    Private Sub Tdenthang_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub Tdenthang_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Tdenthang.KeyPress
         If e.KeyChar <> ChrW(Keys.Back) Then
             If Char.IsNumber(e.KeyChar) Then
                 Exit Sub
@@ -305,7 +312,7 @@ Public Class khaithac
         End If
     End Sub
 
-    Private Sub Tdennam_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub Tdennam_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Tdennam.KeyPress
         If e.KeyChar <> ChrW(Keys.Back) Then
             If Char.IsNumber(e.KeyChar) Then
                 Exit Sub

@@ -11,6 +11,7 @@ Namespace Global.System.Data.OleDb
         Implements IDisposable
         Public Property ConnectionString As String
         Friend Sqlite As SqliteConnection
+        Friend File As String
 
         Shared Sub New()
             SqliteFunction.RegisterFunction(GetType(ValFunction))
@@ -41,7 +42,8 @@ Namespace Global.System.Data.OleDb
         Public Sub Open()
             Close()
             Dim source = Regex.Match(ConnectionString, "Data Source=([^;]*)", RegexOptions.IgnoreCase).Groups(1).Value
-            Sqlite = New SqliteConnection("Data Source=" & FilePath(source))
+            File = IO.Path.GetFullPath(FilePath(source))
+            Sqlite = New SqliteConnection("Data Source=" & File)
             Sqlite.Open()
         End Sub
 
@@ -100,7 +102,7 @@ Namespace Global.System.Data.OleDb
         End Function
 
         ' Turns the Jet SQL into SQLite's: each other file named in it is attached for the statement
-        ' and detached after it; an INTO an Excel sheet is taken out and handed to work as the
+        ' and detached after it (the connection's own file is its main schema); an INTO an Excel sheet is taken out and handed to work as the
         ' file and the sheet; each ? becomes a numbered parameter.
         Friend Function Run(Of T)(work As Func(Of SqliteCommand, Tuple(Of String, String), T)) As T
             If Connection Is Nothing OrElse Connection.Sqlite Is Nothing Then Throw New InvalidOperationException("The connection is not open.")
@@ -115,7 +117,8 @@ Namespace Global.System.Data.OleDb
             End If
             Dim files As New List(Of String)
             Dim attach As MatchEvaluator = Function(m)
-                                               Dim file = OleDbConnection.FilePath(m.Groups("file").Value)
+                                               Dim file = IO.Path.GetFullPath(OleDbConnection.FilePath(m.Groups("file").Value))
+                                               If file = Connection.File Then Return m.Groups("pre").Value & "main." & m.Groups("table").Value
                                                If Not files.Contains(file) Then files.Add(file)
                                                Return m.Groups("pre").Value & "f" & files.IndexOf(file) & "." & m.Groups("table").Value
                                            End Function
