@@ -102,8 +102,9 @@ Namespace Global.System.Data.OleDb
         End Function
 
         ' Turns the Jet SQL into SQLite's: each other file named in it is attached for the statement
-        ' and detached after it (the connection's own file is its main schema); an INTO an Excel sheet is taken out and handed to work as the
-        ' file and the sheet; each ? becomes a numbered parameter.
+        ' and detached after it (the connection's own file is its main schema); an INTO an Excel
+        ' sheet is taken out and handed to work as the file and the sheet; each ? becomes a
+        ' numbered parameter.
         Friend Function Run(Of T)(work As Func(Of SqliteCommand, Tuple(Of String, String), T)) As T
             If Connection Is Nothing OrElse Connection.Sqlite Is Nothing Then Throw New InvalidOperationException("The connection is not open.")
             Dim sql = CommandText
@@ -135,20 +136,21 @@ Namespace Global.System.Data.OleDb
                     cmd.Parameters.AddWithValue("@p" & i, Parameters.Values(i))
                 Next
                 For i = 0 To files.Count - 1
-                    Execute("ATTACH DATABASE '" & files(i).Replace("'", "''") & "' AS f" & i)
+                    Execute("ATTACH DATABASE @file AS f" & i, files(i))
                 Next
                 Try
                     Return work(cmd, excel)
                 Finally
                     For i = 0 To files.Count - 1
-                        Execute("DETACH DATABASE f" & i)
+                        Execute("DETACH DATABASE f" & i, Nothing)
                     Next
                 End Try
             End Using
         End Function
 
-        Private Sub Execute(sql As String)
+        Private Sub Execute(sql As String, file As String)
             Using cmd As New SqliteCommand(sql, Connection.Sqlite)
+                cmd.Parameters.AddWithValue("@file", file)
                 cmd.ExecuteNonQuery()
             End Using
         End Sub

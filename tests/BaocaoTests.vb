@@ -5,36 +5,29 @@ Module BaocaoTests
         Modal(Of baocao)(AddressOf f.Bbaocao.PerformClick, check)
     End Sub
 
-    ' The rows of the viewer's DataSet1 as cot2=C3, in the order of cot2.
-    Function Dong(b As baocao) As String
-        Dim dt As DataTable = b.ReportViewer1.LocalReport.DataSources("DataSet1").Value
-        Return String.Join(" ", dt.Rows.Cast(Of DataRow).OrderBy(Function(r) r("cot2").ToString).Select(Function(r) r("cot2") & "=" & r("C3")))
-    End Function
-
     <Test>
     Sub EachLevelReportsItsRowsSummedByArticle()
         Baocao("3", 0,
             Sub(b)
-                Equal("134=1 168=2 173=4", Dong(b))
-                Dim dt As DataTable = b.ReportViewer1.LocalReport.DataSources("DataSet1").Value
+                Equal("134=1 168=2 173=4", Dong(b.ReportViewer1))
+                Dim dt = Bang(b.ReportViewer1)
                 Equal("Tội trộm cắp tài sản", dt.Select("cot2='173'")(0)("cot1"))
                 Equal("Thành phố Mẫu, ngày " & Now.ToString("dd/MM/yyyy"), b.Tngaybc.Text)
                 b.Button1.PerformClick()
-                Dim p = b.ReportViewer1.LocalReport.Parameters
                 Equal("Thống kê cấp tỉnh|Từ ngày 01/03/2021 đến ngày 31/03/2021|" & b.Tngaybc.Text,
-                      String.Join("|", {"capbaocao", "thoigian", "ngayky"}.Select(Function(n) p.Single(Function(x) x.Name = n).Values(0))))
+                      String.Join("|", {"capbaocao", "thoigian", "ngayky"}.Select(Function(n) Thamso(b.ReportViewer1, n))))
                 b.Button3.PerformClick()
                 Equal("C31", b.ReportViewer1.Controls.OfType(Of DataGridView).Single().Columns(2).Name)
                 b.Button2.PerformClick()
                 Equal(False, b.Visible)
             End Sub)
-        Baocao("3", 1, Sub(b) Equal("123=1 173=6", Dong(b)))
+        Baocao("3", 1, Sub(b) Equal("123=1 173=6", Dong(b.ReportViewer1)))
         ' Both levels: haicap is rebuilt from tdata and hdata first.
         Baocao("3", 2,
             Sub(b)
-                Equal("123=1 134=1 168=2 173=10", Dong(b))
+                Equal("123=1 134=1 168=2 173=10", Dong(b.ReportViewer1))
                 b.Button1.PerformClick()
-                Equal("Thống kê cấp tỉnh + huyện", b.ReportViewer1.LocalReport.Parameters.Single(Function(x) x.Name = "capbaocao").Values(0))
+                Equal("Thống kê cấp tỉnh + huyện", Thamso(b.ReportViewer1, "capbaocao"))
             End Sub)
     End Sub
 
@@ -42,8 +35,8 @@ Module BaocaoTests
     Sub ArticleMissingFromDlKeepsItsRowWithNoName()
         Baocao("4", 1,
             Sub(b)
-                Equal("173=2 999=1", Dong(b))
-                Dim dt As DataTable = b.ReportViewer1.LocalReport.DataSources("DataSet1").Value
+                Equal("173=2 999=1", Dong(b.ReportViewer1))
+                Dim dt = Bang(b.ReportViewer1)
                 Equal("", dt.Select("cot2='999'")(0)("cot1").ToString)
             End Sub)
     End Sub

@@ -93,6 +93,19 @@ Module Chay
         If loi IsNot Nothing Then Throw New Exception("in " & GetType(T).Name, loi)
     End Sub
 
+    ' The viewer's DataSet1, its rows as cot2=C3 in the order of cot2, and a parameter's value.
+    Function Bang(v As Microsoft.Reporting.WinForms.ReportViewer) As DataTable
+        Return v.LocalReport.DataSources("DataSet1").Value
+    End Function
+
+    Function Dong(v As Microsoft.Reporting.WinForms.ReportViewer) As String
+        Return String.Join(" ", Bang(v).Rows.Cast(Of DataRow).OrderBy(Function(r) r("cot2").ToString).Select(Function(r) r("cot2") & "=" & r("C3")))
+    End Function
+
+    Function Thamso(v As Microsoft.Reporting.WinForms.ReportViewer, ten As String) As String
+        Return v.LocalReport.Parameters.Single(Function(p) p.Name = ten).Values(0)
+    End Function
+
     Sub Equal(Of V)(expected As V, actual As V, Optional what As String = "")
         If Not Object.Equals(expected, actual) Then Throw New Exception(what & " expected <" & expected.ToString & "> but was <" & If(actual Is Nothing, "Nothing", actual.ToString) & ">")
     End Sub

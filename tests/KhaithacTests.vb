@@ -16,33 +16,23 @@ Module KhaithacTests
         k.Ttuthang.Text = tuthang : k.Ttunam.Text = "2021" : k.Tdenthang.Text = denthang : k.Tdennam.Text = "2021"
     End Sub
 
-    ' The grouped rows in the viewer's DataSet1, as cot2=C3 in the order of cot2.
-    Function Tong(k As khaithac) As String
-        Dim dt As DataTable = k.ReportViewer1.LocalReport.DataSources("DataSet1").Value
-        Return String.Join(" ", dt.Rows.Cast(Of DataRow).OrderBy(Function(r) r("cot2").ToString).Select(Function(r) r("cot2") & "=" & r("C3")))
-    End Function
-
-    Function Thamso(k As khaithac, ten As String) As String
-        Return k.ReportViewer1.LocalReport.Parameters.Single(Function(p) p.Name = ten).Values(0)
-    End Function
-
     <Test>
     Sub RangeGroupedByArticleAddsTheMonthsOfBothLevels()
         Khaithac(Sub(k) Khoang(k, "2", "4"),
             Sub(k)
                 ' February has no file and is skipped; March and April are added together.
-                Equal("123=2 134=1 168=2 173=15 999=1", Tong(k))
-                Dim dt As DataTable = k.ReportViewer1.LocalReport.DataSources("DataSet1").Value
+                Equal("123=2 134=1 168=2 173=15 999=1", Dong(k.ReportViewer1))
+                Dim dt = Bang(k.ReportViewer1)
                 Equal("Tội trộm cắp tài sản|", dt.Select("cot2='173'")(0)("cot1") & "|" & dt.Select("cot2='999'")(0)("cot1").ToString)
                 k.Bp1.PerformClick()
                 k.Bp1.PerformClick()
-                Equal("Cộng dồn  Hai cấp" & vbCrLf, Thamso(k, "capbaocao"))
-                Equal("Từ tháng 2/2021 đến tháng 4/2021", Thamso(k, "thoigian"))
+                Equal("Cộng dồn  Hai cấp" & vbCrLf, Thamso(k.ReportViewer1, "capbaocao"))
+                Equal("Từ tháng 2/2021 đến tháng 4/2021", Thamso(k.ReportViewer1, "thoigian"))
                 Dim luoi = k.ReportViewer1.Controls.OfType(Of DataGridView).Single()
                 Equal("cot2 cot1 C3 C30", String.Join(" ", luoi.Columns(0).Name, luoi.Columns(1).Name, luoi.Columns(2).Name, luoi.Columns(luoi.ColumnCount - 1).Name))
                 k.Bp2.PerformClick()
                 Equal("C31 C57", luoi.Columns(2).Name & " " & luoi.Columns(luoi.ColumnCount - 1).Name)
-                Equal("Cộng dồn  Hai cấp" & vbCrLf, Thamso(k, "capbaocao"))
+                Equal("Cộng dồn  Hai cấp" & vbCrLf, Thamso(k.ReportViewer1, "capbaocao"))
             End Sub)
     End Sub
 
@@ -53,15 +43,15 @@ Module KhaithacTests
                      k.Ccap.Text = "Cấp tỉnh"
                      k.ckieuin.Text = "In theo chương"
                  End Sub,
-                 Sub(k) Equal("XIV=2 XVI=9", Tong(k)))
+                 Sub(k) Equal("XIV=2 XVI=9", Dong(k.ReportViewer1)))
         Khaithac(Sub(k)
                      Khoang(k, "3", "4")
                      k.Ccap.Text = "Cấp huyện"
                      k.ckieuin.Text = "In theo đơn vị"
                  End Sub,
                  Sub(k)
-                     Equal("01=9 02=1", Tong(k))
-                     Dim dt As DataTable = k.ReportViewer1.LocalReport.DataSources("DataSet1").Value
+                     Equal("01=9 02=1", Dong(k.ReportViewer1))
+                     Dim dt = Bang(k.ReportViewer1)
                      Equal("Công an huyện Tây", dt.Select("cot2='02'")(0)("cot1"))
                  End Sub)
     End Sub
@@ -71,15 +61,15 @@ Module KhaithacTests
         Khaithac(Sub(k)
                      Khoang(k, "3", "4")
                      k.Tdonvi.Text = "50"
-                 End Sub, Sub(k) Equal("134=1 173=7", Tong(k)))
+                 End Sub, Sub(k) Equal("134=1 173=7", Dong(k.ReportViewer1)))
         Khaithac(Sub(k)
                      Khoang(k, "3", "4")
                      k.Tdieuluat.Text = "173"
-                 End Sub, Sub(k) Equal("173=15", Tong(k)))
+                 End Sub, Sub(k) Equal("173=15", Dong(k.ReportViewer1)))
         Khaithac(Sub(k)
                      Khoang(k, "3", "4")
                      k.Tchuong.Text = "XIV"
-                 End Sub, Sub(k) Equal("123=2 134=1", Tong(k)))
+                 End Sub, Sub(k) Equal("123=2 134=1", Dong(k.ReportViewer1)))
     End Sub
 
     <Test>
@@ -90,9 +80,9 @@ Module KhaithacTests
                      k.Ccap.Text = "Cấp tỉnh"
                  End Sub,
                  Sub(k)
-                     Equal("168=8 173=20", Tong(k))
+                     Equal("168=8 173=20", Dong(k.ReportViewer1))
                      k.Bp2.PerformClick()
-                     Equal("6 tháng  2021|.Cấp tỉnh", Thamso(k, "thoigian") & "|" & Thamso(k, "capbaocao"))
+                     Equal("6 tháng  2021|.Cấp tỉnh", Thamso(k.ReportViewer1, "thoigian") & "|" & Thamso(k.ReportViewer1, "capbaocao"))
                  End Sub)
     End Sub
 
