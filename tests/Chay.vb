@@ -14,7 +14,7 @@ Module Chay
     ' The texts of the message boxes that the program showed, each closed as it appears.
     Public Thongbao As New List(Of String)
 
-    Function Main() As Integer
+    Sub Main()
         goc = IO.Path.GetFullPath(AppDomain.CurrentDomain.BaseDirectory & "../../../../tkt19")
         Dim dong As New Timer With {.Interval = 30}
         AddHandler dong.Tick, Sub()
@@ -42,8 +42,7 @@ Module Chay
         Next
         Console.WriteLine(tests.Count() - loi & " passed, " & loi & " failed")
         Environment.Exit(loi)
-        Return loi
-    End Function
+    End Sub
 
     ''' <summary>
     ''' A fresh copy of the built data folder, and the main form opened on it as the start does,
@@ -67,7 +66,8 @@ Module Chay
 
     ''' <summary>
     ''' Runs start, which opens a dialog of type T, runs act on the dialog once it shows,
-    ''' then closes it; one of the program's own forms is disposed, so that the next press makes a new one.
+    ''' then closes it. One of the program's own forms is disposed, so that the next press makes a
+    ''' new one.
     ''' </summary>
     Sub Modal(Of T As Form)(start As Action, act As Action(Of T))
         Dim loi As Exception = Nothing
