@@ -58,12 +58,12 @@ Public Class chinh
         Dim bang As String = Chonky()
         If bang Is Nothing Then Exit Sub
         _bang = bang
-        nhap.ShowDialog()
+        Using f As New nhap : f.ShowDialog() : End Using
     End Sub
 
     Private Sub Bkhaithac_Click(sender As Object, e As EventArgs) Handles Bkhaithac.Click
         If Chonky() Is Nothing Then Exit Sub
-        khaithac.ShowDialog()
+        Using f As New khaithac : f.ShowDialog() : End Using
     End Sub
 
     Private Sub Bkiemtra_Click(sender As Object, e As EventArgs) Handles Bkiemtra.Click
@@ -71,7 +71,7 @@ Public Class chinh
         If bang Is Nothing Then Exit Sub
         ' kiemtracheo picks the units and the other forms' tables by the first letter of _bang.
         _bang = If(bang = "tdata", "tdata", "hdata")
-        kiemtracheo.ShowDialog()
+        Using f As New kiemtracheo : f.ShowDialog() : End Using
     End Sub
 
     Private Sub Bbaocao_Click(sender As Object, e As EventArgs) Handles Bbaocao.Click
@@ -81,7 +81,7 @@ Public Class chinh
         _bang = bang
         tbaocao()
         _bang = {"vtinh", "vhuyen", "vhaicap"}(Ccap.SelectedIndex)
-        baocao.ShowDialog()
+        Using f As New baocao : f.ShowDialog() : End Using
     End Sub
 
     Private Sub Bthoat_Click(sender As Object, e As EventArgs) Handles Bthoat.Click

@@ -40,4 +40,20 @@ Module BaocaoTests
                 Equal("", dt.Select("cot2='999'")(0)("cot1").ToString)
             End Sub)
     End Sub
+
+    <Test>
+    Sub EachPressOpensTheScreenAfresh()
+        Dim f = Batdau("3", "2021", 2)
+        Modal(Of baocao)(AddressOf f.Bbaocao.PerformClick, Sub(b) Equal("123=1 134=1 168=2 173=10", Dong(b.ReportViewer1)))
+        f.Tthang.Text = "13" : f.Ccap.SelectedIndex = 0
+        Modal(Of baocao)(AddressOf f.Bbaocao.PerformClick, Sub(b) Equal("168=8 173=20", Dong(b.ReportViewer1)))
+        For Each lan In {1, 2}
+            Modal(Of khaithac)(AddressOf f.Bkhaithac.PerformClick,
+                Sub(k)
+                    Equal(True, k.Bthuchien.Enabled)
+                    KhaithacTests.Khoang(k, "3", "3")
+                    k.Bthuchien.PerformClick()
+                End Sub)
+        Next
+    End Sub
 End Module

@@ -66,19 +66,16 @@ Module Chay
 
     ''' <summary>
     ''' Runs start, which opens a dialog of type T, runs act on the dialog once it shows,
-    ''' then closes it. One of the program's own forms is disposed, so that the next press makes a
-    ''' new one.
+    ''' then closes it.
     ''' </summary>
     Sub Modal(Of T As Form)(start As Action, act As Action(Of T))
         Dim loi As Exception = Nothing
-        Dim hien As T = Nothing
         Dim truoc = Application.OpenForms.Cast(Of Form).Where(Function(x) x.Visible).ToList()
         Dim cho As New Timer With {.Interval = 50}
         AddHandler cho.Tick, Sub()
                                  Dim f = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(x) x.Visible And Not truoc.Contains(x))
                                  If f Is Nothing Then Return
                                  cho.Stop()
-                                 hien = f
                                  Try
                                      act(f)
                                  Catch ex As Exception
@@ -89,7 +86,6 @@ Module Chay
         cho.Start()
         start()
         cho.Dispose()
-        If hien IsNot Nothing AndAlso hien.GetType().Assembly Is GetType(chinh).Assembly Then hien.Dispose()
         If loi IsNot Nothing Then Throw New Exception("in " & GetType(T).Name, loi)
     End Sub
 
