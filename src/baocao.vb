@@ -79,11 +79,12 @@ Public Class baocao
         ' early.
         sql = "select * from [" + Replace(_bang, "]", "") + "]"
         con.ConnectionString = _fdata
-        ' The connection stays open after Fill until the Exit button closes it.
+        ' The connection is closed again once the rows are read, whichever way the window closes.
         con.Open()
 
         da = New OleDbDataAdapter(sql, con)
         da.Fill(dt)
+        con.Close()
 
         ' Reset returns the viewer to its default state, so the data sources must be added after
         ' this call.

@@ -21,13 +21,13 @@ Public Class khaithac
         Dim mcom As OleDb.OleDbCommand
         Dim dt As System.Data.DataTable
         Dim rds As Microsoft.Reporting.WinForms.ReportDataSource
-        ' An empty box is skipped and the field keeps its earlier value. Non-numeric text fails
-        ' the implicit conversion to Integer.
-        If Ttunam.Text <> Nothing Then xtunam = Ttunam.Text
-        If Tdennam.Text <> Nothing Then xdennam = Tdennam.Text
-        If Ttuthang.Text <> Nothing Then xtuthang = Ttuthang.Text
-        If Tdenthang.Text <> Nothing Then xdenthang = Tdenthang.Text
-        If mnam.Text <> Nothing Then xcanam = mnam.Text
+        ' An empty box is skipped and the field keeps its earlier value. Val reads the number at
+        ' the start of the text, 0 where there is none, which the period check below rejects.
+        If Ttunam.Text <> Nothing Then xtunam = Val(Ttunam.Text)
+        If Tdennam.Text <> Nothing Then xdennam = Val(Tdennam.Text)
+        If Ttuthang.Text <> Nothing Then xtuthang = Val(Ttuthang.Text)
+        If Tdenthang.Text <> Nothing Then xdenthang = Val(Tdenthang.Text)
+        If mnam.Text <> Nothing Then xcanam = Val(mnam.Text)
         If xcanam > 0 Then 'xu ly ngam
             xtunam = xcanam : xdennam = xcanam
             Dim group As System.Collections.Generic.IEnumerable(Of RadioButton) = GroupBox1.Controls.OfType(Of RadioButton)()
@@ -40,10 +40,11 @@ Public Class khaithac
                 End If
             Next
         End If
-        ' Months 13 and 14 are allowed because they stand for the half-year and full-year periods.
+        ' Months 13 and 14 stand for the half-year and full-year periods, and are allowed in that
+        ' mode alone: a month range that reached them would add those totals to its months.
         ' Years before 2019 are rejected, which also keeps the year part of the file name at two
         ' digits.
-        If xtuthang < 1 Or xdenthang < 1 Or xtuthang > 14 Or xdenthang > 14 Or xtunam < 2019 Or xdennam < xtunam Then
+        If xtuthang < 1 Or xdenthang < 1 Or xtuthang > 14 Or xdenthang > 14 Or (xcanam = 0 And (xtuthang > 12 Or xdenthang > 12)) Or xtunam < 2019 Or xdennam < xtunam Then
             MsgBox("Xem lại kỳ thống kê!- Kết quả sẽ không chính xác")
         Else
             cn = New OleDb.OleDbConnection
@@ -133,18 +134,18 @@ Public Class khaithac
                 cn = New OleDb.OleDbConnection(_fdata)
                 cn.Open()
                 Try
-                    ' SELECT INTO creates the sheet tonghop through the Excel driver. It fails if
-                    ' the target already holds that sheet, and the error is only shown as a
-                    ' message.
-                    sql = sql & " INTO [Excel 12.0 Xml;DATABASE=" & ftam & ".xlsx;HDR=Yes;].[tonghop] " & knhom
+                    ' SELECT INTO creates the sheet tonghop, through the Excel driver, in the file
+                    ' chosen, which the dialog has given its .xlsx. It fails if the target already
+                    ' holds that sheet, and the error is only shown as a message.
+                    sql = sql & " INTO [Excel 12.0 Xml;DATABASE=" & ftam & ";HDR=Yes;].[tonghop] " & knhom
                     mcom = New OleDb.OleDbCommand(sql, cn)
                     mcom.ExecuteNonQuery()
+                    MsgBox("Đã thực hiện xong!")
                 Catch ex As Exception
                     MsgBox("Tên file không hợp lệ hoặc đã tồn tại!")
                 End Try
                 cn.Close()
                 mcom.Dispose()
-                MsgBox("Đã thực hiện xong!")
             Else
                 ' The connection was closed earlier, but Fill opens a closed connection itself and
                 ' closes it again afterwards.

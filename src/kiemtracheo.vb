@@ -9,7 +9,7 @@ Public Class kiemtracheo
         Dim sqla As String
         thongbao.Text = "Đang tính toán..."
         thongbao.Refresh()
-        Dim k, m As Integer
+        Dim k, m As Long
         Dim cadmincmd As New OleDb.OleDbCommand
         Dim mdv(100) As String
         Dim cn As OleDb.OleDbConnection
@@ -77,7 +77,7 @@ Public Class kiemtracheo
                 adap2.SelectCommand.Parameters.AddWithValue("@dv", mdv(kk))
                 adap2.Fill(hangd)
                 If Not vthuc(i).Item("vb10").ToString = Nothing Then
-                    ' Both sums are converted to Integer, so fractional totals are rounded before
+                    ' Both sums are converted to Long, so fractional totals are rounded before
                     ' the comparison.
                     k = vthuc(i).Item("vb10").ToString
                 Else

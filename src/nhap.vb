@@ -154,7 +154,14 @@ Public Class nhap
                 For i As Integer = 1 To _sltruong
                     cmd.Parameters.AddWithValue("?", Me.Controls("textbox" & i.ToString).Text)
                 Next
-                cmd.ExecuteNonQuery()
+                Try
+                    cmd.ExecuteNonQuery()
+                Catch ex As Exception
+                    ' The shared connection is closed before the error goes on, so that the next
+                    ' save or delete can open it.
+                    con.Close()
+                    Throw
+                End Try
                 cmd.Dispose()
                 ds.Dispose()
                 adt.Dispose()
@@ -184,7 +191,12 @@ Public Class nhap
                 Next
                 ' The id parameter is added last because "where id=?" is the last placeholder.
                 cmd.Parameters.AddWithValue("?", Tid.Text)
-                cmd.ExecuteNonQuery()
+                Try
+                    cmd.ExecuteNonQuery()
+                Catch ex As Exception
+                    con.Close()
+                    Throw
+                End Try
                 cmd.Dispose()
                 ds.Dispose()
                 adt.Dispose()
@@ -283,7 +295,12 @@ Public Class nhap
             con.Open()
             cmd = New OleDbCommand(lsetval, con)
             cmd.Parameters.AddWithValue("?", Tid.Text)
-            cmd.ExecuteNonQuery()
+            Try
+                cmd.ExecuteNonQuery()
+            Catch ex As Exception
+                con.Close()
+                Throw
+            End Try
             cmd.Dispose()
             ds.Dispose()
             adt.Dispose()
@@ -401,6 +418,7 @@ Public Class nhap
                 cmd.Parameters.AddWithValue("?", v)
             Next
             cmd.ExecuteNonQuery()
+            MsgBox("Một bản ghi đã được cập nhật!")
         Catch ex As Exception
             MsgBox("Dữ liệu chưa hợp lệ!")
         End Try
@@ -409,7 +427,6 @@ Public Class nhap
         adt.Fill(ds, _bang)
         con.Close()
         cmd.Dispose()
-        MsgBox("Một bản ghi đã được cập nhật!")
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
@@ -426,6 +443,7 @@ Public Class nhap
                 cmd = New OleDbCommand(q, con)
                 cmd.Parameters.AddWithValue("?", id1)
                 cmd.ExecuteNonQuery()
+                MsgBox("Một bản ghi đã xóa!")
             Catch ex As Exception
                 MsgBox("Dữ liệu chưa hợp lệ!")
             End Try
@@ -436,8 +454,6 @@ Public Class nhap
             adt.Dispose()
             con.Close()
             cmd.Dispose()
-
-            MsgBox("Một bản ghi đã xóa!")
         End If
     End Sub
 

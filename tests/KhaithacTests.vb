@@ -94,7 +94,7 @@ Module KhaithacTests
                       k.Ccap.Text = "Cấp tỉnh"
                       k.cexcel.Checked = True
                       k.SaveFileDialog1.FileName = _thumuc & "kq.xlsx"
-                      tep = _thumuc & "kq.xlsx.xlsx"
+                      tep = _thumuc & "kq.xlsx"
                       Modal(Of Form)(AddressOf k.Bthuchien.PerformClick, Sub(d) d.Controls.OfType(Of Button).Single(Function(b) b.Text = "Save").PerformClick())
                   End Sub
         Khaithac(luu,
@@ -104,26 +104,35 @@ Module KhaithacTests
                 Equal("cot2 cot1 C3 C57", String.Join(" ", rows(0).Keys.Take(3)) & " " & rows(0).Keys.Last())
                 Equal("123=1 134=1 168=2 173=7", String.Join(" ", rows.OrderBy(Function(r) r("cot2").ToString).Select(Function(r) r("cot2") & "=" & r("C3"))))
             End Sub)
-        ' Where the file exists, the run is refused and leaves it as it is.
+        ' Where the file exists, the run is refused, with no word of success, and leaves it as it is
+        ' (the dialog's overwrite question is taken as answered yes).
         Khaithac(Sub(k)
-                     IO.File.WriteAllText(_thumuc & "kq.xlsx.xlsx", "")
+                     IO.File.WriteAllText(_thumuc & "kq.xlsx", "")
+                     k.SaveFileDialog1.OverwritePrompt = False
                      Thongbao.Clear()
                      luu(k)
                  End Sub,
                  Sub(k)
-                     Equal("Tên file không hợp lệ hoặc đã tồn tại!", Thongbao(0))
+                     Equal("Tên file không hợp lệ hoặc đã tồn tại!|False", Thongbao.Last & "|" & Thongbao.Contains("Đã thực hiện xong!"))
                      Equal(0L, New IO.FileInfo(tep).Length)
                  End Sub)
     End Sub
 
     <Test>
     Sub WrongPeriodRunsNothing()
-        Khaithac(Sub(k) Khoang(k, "4", "15"),
-            Sub(k)
-                Equal("Xem lại kỳ thống kê!- Kết quả sẽ không chính xác", Thongbao.Last)
-                Equal(0, k.ReportViewer1.LocalReport.DataSources.Count)
-                Equal(False, k.Bp1.Enabled)
-            End Sub)
+        ' Past month 14; the half and full years (13, 14) in a month range; a year that is no number.
+        For Each ky In {"4|15|2021", "1|14|2021", "3|4|năm"}
+            Dim p = ky.Split("|"c)
+            Khaithac(Sub(k)
+                         Khoang(k, p(0), p(1))
+                         k.Ttunam.Text = p(2)
+                     End Sub,
+                Sub(k)
+                    Equal("Xem lại kỳ thống kê!- Kết quả sẽ không chính xác", Thongbao.Last, ky)
+                    Equal(0, k.ReportViewer1.LocalReport.DataSources.Count)
+                    Equal(False, k.Bp1.Enabled)
+                End Sub)
+        Next
     End Sub
 
     <Test>

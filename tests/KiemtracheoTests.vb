@@ -49,4 +49,14 @@ Module KiemtracheoTests
                    End Sub,
                 Sub(k) Equal("Đơn vị 51: B10(C3)<>B02(C5)" & vbCrLf, k.noidungloi.Text))
     End Sub
+
+    <Test>
+    Sub TotalsPastTheIntegerRangeAreCompared()
+        ' Unit 51's C3 is three thousand million in B10 and in B02's C5: they agree.
+        Kiemtra(0, Sub()
+                       Doc(_sdriver & "Data Source=" & _thumuc & "data/B100321.t01", "update tdata set C3=3000000000 where dv='51'")
+                       Doc(_sdriver & "Data Source=" & _thumuc & "data/B020321.t01", "update tdata set C5=3000000000 where dv='51'")
+                   End Sub,
+                Sub(k) Equal("|Đã xong!", k.noidungloi.Text & "|" & k.thongbao.Text))
+    End Sub
 End Module
