@@ -26,7 +26,7 @@ Partial Class khaithac
         Me.Label5 = New System.Windows.Forms.Label()
         Me.Label6 = New System.Windows.Forms.Label()
         Me.Tdonvi = New System.Windows.Forms.TextBox()
-        Me.Bkhaithac = New System.Windows.Forms.Button()
+        Me.Bdonvi = New System.Windows.Forms.Button()
         Me.Bthuchien = New System.Windows.Forms.Button()
         Me.Bthoat = New System.Windows.Forms.Button()
         Me.ReportViewer1 = New Microsoft.Reporting.WinForms.ReportViewer()
@@ -97,15 +97,15 @@ Partial Class khaithac
         Me.Tdonvi.Size = New System.Drawing.Size(89, 22)
         Me.Tdonvi.TabIndex = 11
         '
-        'Bkhaithac
+        'Bdonvi
         '
-        Me.Bkhaithac.Location = New System.Drawing.Point(191, 258)
-        Me.Bkhaithac.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
-        Me.Bkhaithac.Name = "Bkhaithac"
-        Me.Bkhaithac.Size = New System.Drawing.Size(67, 32)
-        Me.Bkhaithac.TabIndex = 12
-        Me.Bkhaithac.Text = "..."
-        Me.Bkhaithac.UseVisualStyleBackColor = True
+        Me.Bdonvi.Location = New System.Drawing.Point(191, 258)
+        Me.Bdonvi.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.Bdonvi.Name = "Bdonvi"
+        Me.Bdonvi.Size = New System.Drawing.Size(67, 32)
+        Me.Bdonvi.TabIndex = 12
+        Me.Bdonvi.Text = "..."
+        Me.Bdonvi.UseVisualStyleBackColor = True
         '
         'Bthuchien
         '
@@ -424,7 +424,7 @@ Partial Class khaithac
         Me.Controls.Add(Me.ReportViewer1)
         Me.Controls.Add(Me.Bthoat)
         Me.Controls.Add(Me.Bthuchien)
-        Me.Controls.Add(Me.Bkhaithac)
+        Me.Controls.Add(Me.Bdonvi)
         Me.Controls.Add(Me.Tdonvi)
         Me.Controls.Add(Me.Label6)
         Me.Controls.Add(Me.Label5)
@@ -444,7 +444,7 @@ Partial Class khaithac
     Friend WithEvents Label5 As System.Windows.Forms.Label
     Friend WithEvents Label6 As System.Windows.Forms.Label
     Friend WithEvents Tdonvi As System.Windows.Forms.TextBox
-    Friend WithEvents Bkhaithac As System.Windows.Forms.Button
+    Friend WithEvents Bdonvi As System.Windows.Forms.Button
     Friend WithEvents Bthuchien As System.Windows.Forms.Button
     Friend WithEvents Bthoat As System.Windows.Forms.Button
     Friend WithEvents ReportViewer1 As Microsoft.Reporting.WinForms.ReportViewer

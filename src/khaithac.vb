@@ -167,7 +167,7 @@ Public Class khaithac
         End If
     End Sub
 
-    Private Sub Bkhaithac_Click(sender As Object, e As EventArgs) Handles Bkhaithac.Click
+    Private Sub Bdonvi_Click(sender As Object, e As EventArgs) Handles Bdonvi.Click
         ' _bang tells the lookup dialog which level's units to offer. "haicap" means both levels.
         _bang = "haicap"
         If Ccap.Text = "Cấp tỉnh" Then _bang = "tdata"

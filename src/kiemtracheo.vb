@@ -119,7 +119,7 @@ Public Class kiemtracheo
         noidungloi.Text = ""
     End Sub
 
-    Private Sub Button2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         ' False overwrites test.txt on every export rather than appending to it.
         Dim objWriter As System.IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(_thumuc + "test.txt", False)
 
