@@ -88,8 +88,7 @@ Module Module1
     Sub cong2cap()
         Dim cmd As New OleDb.OleDbCommand
         Dim strsql As String
-        Dim cn As New OleDb.OleDbConnection
-        cn = New OleDb.OleDbConnection(_fdata)
+        Dim cn As New OleDb.OleDbConnection(_fdata)
         cn.Open()
         ' haicap is rebuilt from tdata rows, then hdata rows. SELECT * requires both to match
         ' haicap's column layout.

@@ -12,7 +12,7 @@ Public Class khaithac
 
     Private Sub Bthuchien_Click(sender As Object, e As EventArgs) Handles Bthuchien.Click
         Dim rdo As RadioButton
-        Dim mkt, dtdata, ftam As String
+        Dim dtdata, ftam As String
         ' Reset on every run so a year typed earlier does not force half/full-year mode once the
         ' box is cleared.
         xcanam = 0
@@ -47,9 +47,6 @@ Public Class khaithac
         If xtuthang < 1 Or xdenthang < 1 Or xtuthang > 14 Or xdenthang > 14 Or (xcanam = 0 And (xtuthang > 12 Or xdenthang > 12)) Or xtunam < 2019 Or xdennam < xtunam Then
             MsgBox("Xem lại kỳ thống kê!- Kết quả sẽ không chính xác")
         Else
-            cn = New OleDb.OleDbConnection
-            mcom = New OleDb.OleDbCommand
-            mkt = ""
             cn = New OleDb.OleDbConnection(_fdata)
             cn.Open()
             'xoa bang tam

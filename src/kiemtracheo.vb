@@ -54,7 +54,6 @@ Public Class kiemtracheo
             adap1.SelectCommand.Parameters.AddWithValue("@dv", mdv(kk))
             adap1.Fill(hangc)
 
-            Dim cmd As OleDb.OleDbCommandBuilder = New OleDb.OleDbCommandBuilder(adap)
             For i = 0 To m - 1
                 ' A sum over no rows is DBNull, whose text is empty, so it is stored as 0.
                 If Not hangc(0).Item("t" + i.ToString).ToString = Nothing Then

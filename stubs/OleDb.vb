@@ -224,14 +224,6 @@ Namespace Global.System.Data.OleDb
         End Sub
     End Class
 
-    Public Class OleDbCommandBuilder
-        Public Property DataAdapter As OleDbDataAdapter
-
-        Public Sub New(adapter As OleDbDataAdapter)
-            DataAdapter = adapter
-        End Sub
-    End Class
-
     ' Access's val(): the number at the start of a text, 0 where there is none.
     <SqliteFunction(Name:="val", Arguments:=1, FuncType:=FunctionType.Scalar)>
     Public Class ValFunction
