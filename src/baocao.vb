@@ -14,7 +14,6 @@ Public Class baocao
         ReportViewer1.LocalReport.ReportPath = _thumuc + "\b" + _bieu + "\bcchuan.rdlc"
         Dim rp As ReportParameter
         Dim rplist As New List(Of ReportParameter)
-        rp = Nothing
         rp = New ReportParameter("tieude", _tenbieu)
         rplist.Add(rp)
         rp = New ReportParameter("coquan", _xcoquan + " " + _xtendonvi)
@@ -104,7 +103,6 @@ Public Class baocao
         ReportViewer1.LocalReport.ReportPath = _thumuc + "\b" + _bieu + "\bcchuanp2.rdlc"
         Dim rp As ReportParameter
         Dim rplist As New List(Of ReportParameter)
-        rp = Nothing
         rp = New ReportParameter("tieude", _tenbieu)
         rplist.Add(rp)
         rp = New ReportParameter("coquan", _xcoquan + " " + _xtendonvi)

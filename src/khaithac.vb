@@ -74,8 +74,8 @@ Public Class khaithac
                 For xthang As Integer = nu To nc
                     ' The period code is a two-digit month plus the year minus 2000. For example,
                     ' March 2021 gives "0321" and the full year 2020 gives "1420".
-                    tky = xthang.ToString & LTrim((xnam - 2000).ToString)
-                    If xthang < 10 Then tky = "0" & LTrim(xthang.ToString) & LTrim((xnam - 2000).ToString)
+                    tky = xthang.ToString & (xnam - 2000).ToString
+                    If xthang < 10 Then tky = "0" & xthang.ToString & (xnam - 2000).ToString
                     ' Periods with no data file are skipped silently.
                     If IO.File.Exists(dtdata & tky & ".t" & _xdonvi) Then
                         'dua du lieu vao bang tam
@@ -184,7 +184,6 @@ Public Class khaithac
         xcapbc = "Cộng dồn "
         Dim reportparameter As Microsoft.Reporting.WinForms.ReportParameter
         Dim lstparameter As New List(Of Microsoft.Reporting.WinForms.ReportParameter)
-        reportparameter = Nothing
         reportparameter = New Microsoft.Reporting.WinForms.ReportParameter("tieude", _tenbieu)
         lstparameter.Add(reportparameter)
         reportparameter = New Microsoft.Reporting.WinForms.ReportParameter("coquan", _xcoquan & " " & _xtendonvi)
@@ -232,7 +231,6 @@ Public Class khaithac
         xcapbc = "Cộng dồn "
         Dim reportparameter As Microsoft.Reporting.WinForms.ReportParameter
         Dim lstparameter As New List(Of Microsoft.Reporting.WinForms.ReportParameter)
-        reportparameter = Nothing
         reportparameter = New Microsoft.Reporting.WinForms.ReportParameter("tieude", _tenbieu)
         lstparameter.Add(reportparameter)
         reportparameter = New Microsoft.Reporting.WinForms.ReportParameter("coquan", _xcoquan & " " & _xtendonvi)

@@ -1,5 +1,4 @@
 Imports System.ComponentModel
-Imports System.Data
 Imports System.Data.OleDb
 ''' <summary>
 ''' Single-record entry form over _bang, with a hidden grid panel (thung) for filtering and editing
@@ -118,8 +117,8 @@ Public Class nhap
         End If
     End Sub
     Private Sub txt_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        ' Only digits and backspace (Chr(8)) are accepted in the count boxes.
-        If e.KeyChar <> Chr(8) Then
+        ' Only digits and backspace are accepted in the count boxes.
+        If e.KeyChar <> ChrW(Keys.Back) Then
             If Char.IsNumber(e.KeyChar) Then
             Else
                 e.Handled = True
