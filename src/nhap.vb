@@ -243,7 +243,7 @@ Public Class nhap
                 MsgBox("Nhập không đúng điều luật!")
                 e.Cancel = True
             Else
-                Dim j As Integer = Nothing
+                Dim j As Integer
                 For j = 0 To ds.Tables(_bang).Rows.Count - 1
                     If RTrim(ds.Tables(_bang).Rows(j).Item("dv").ToString) = RTrim(dv.Text) And _
                      RTrim(ds.Tables(_bang).Rows(j).Item("dl").ToString) = RTrim(Tdl.Text) Then
