@@ -125,6 +125,16 @@ Public Class nhap
             End If
         End If
     End Sub
+    ' Runs a save or delete on the shared connection. Where it fails, the connection is closed
+    ' before the error goes on, so that the next save or delete can open it.
+    Private Sub Chaylenh(ByVal cmd As OleDbCommand)
+        Try
+            cmd.ExecuteNonQuery()
+        Catch ex As Exception
+            con.Close()
+            Throw
+        End Try
+    End Sub
     Private Sub Bghi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bghi.Click
         Dim lsetval As String
         Dim cmd As OleDbCommand = New OleDbCommand()
@@ -153,14 +163,7 @@ Public Class nhap
                 For i As Integer = 1 To _sltruong
                     cmd.Parameters.AddWithValue("?", Me.Controls("textbox" & i.ToString).Text)
                 Next
-                Try
-                    cmd.ExecuteNonQuery()
-                Catch ex As Exception
-                    ' The shared connection is closed before the error goes on, so that the next
-                    ' save or delete can open it.
-                    con.Close()
-                    Throw
-                End Try
+                Chaylenh(cmd)
                 cmd.Dispose()
                 ds.Dispose()
                 adt.Dispose()
@@ -190,12 +193,7 @@ Public Class nhap
                 Next
                 ' The id parameter is added last because "where id=?" is the last placeholder.
                 cmd.Parameters.AddWithValue("?", Tid.Text)
-                Try
-                    cmd.ExecuteNonQuery()
-                Catch ex As Exception
-                    con.Close()
-                    Throw
-                End Try
+                Chaylenh(cmd)
                 cmd.Dispose()
                 ds.Dispose()
                 adt.Dispose()
@@ -294,12 +292,7 @@ Public Class nhap
             con.Open()
             cmd = New OleDbCommand(lsetval, con)
             cmd.Parameters.AddWithValue("?", Tid.Text)
-            Try
-                cmd.ExecuteNonQuery()
-            Catch ex As Exception
-                con.Close()
-                Throw
-            End Try
+            Chaylenh(cmd)
             cmd.Dispose()
             ds.Dispose()
             adt.Dispose()
